@@ -3,13 +3,13 @@ Public Class form1Tests
 
     Private ReadOnly NL As String = Environment.NewLine
     Private ReadOnly f As form1
+    Private Const Hidden = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
 
     ' Starts form1 as the program does: My.Application's OnCreateMainForm picks the main form, then it is shown.
     Public Sub New()
         Dim app = _0増やす.My.MyProject.Application
-        Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
-        app.GetType().GetMethod("OnCreateMainForm", flags).Invoke(app, Nothing)
-        f = GetType(ApplicationServices.WindowsFormsApplicationBase).GetProperty("MainForm", flags).GetValue(app)
+        app.GetType().GetMethod("OnCreateMainForm", Hidden).Invoke(app, Nothing)
+        f = GetType(ApplicationServices.WindowsFormsApplicationBase).GetProperty("MainForm", Hidden).GetValue(app)
         f.Show()
         Application.DoEvents()
     End Sub
@@ -26,7 +26,7 @@ Public Class form1Tests
         AddHandler closer.Tick,
             Sub()
                 For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o IsNot f).ToList()
-                    shown = box.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+                    shown = box.GetType().GetFields(Hidden).
                         Select(Function(fi) TryCast(fi.GetValue(box), String)).FirstOrDefault(Function(s) s IsNot Nothing AndAlso s.EndsWith("。"))
                     box.Close()
                 Next
