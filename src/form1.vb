@@ -58,11 +58,11 @@ Public Class form1
                 Exit Sub
             End If
 
-            ' 改行オプション追加（cbBgn, cbEnd）
-            If cbBgn.Checked Then
+            ' 改行オプション追加（cbBgn, cbEnd）：変換で付いた改行は重ねない
+            If cbBgn.Checked AndAlso Not afterText.StartsWith(vbCrLf) Then
                 afterText = vbCrLf & afterText
             End If
-            If cbEnd.Checked Then
+            If cbEnd.Checked AndAlso Not afterText.EndsWith(vbCrLf) Then
                 afterText &= vbCrLf
             End If
 

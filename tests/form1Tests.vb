@@ -72,14 +72,14 @@ Public Class form1Tests
     End Sub
 
     <Fact>
-    Public Sub Change_WithBreaksAndCopy_WrapsResultAndCopiesIt()
+    Public Sub Change_WithBreaksAndCopy_WrapsResultAndCopiesItAsShown()
         f.cmbQty.SelectedIndex = 1
         f.txtBefore.Text = "7"
         f.cbBgn.Checked = True
         f.cbEnd.Checked = True
         f.btnChange.PerformClick()
         Assert.Equal(vbCrLf & "70" & NL & vbCrLf, f.txtAfter.Text)
-        Assert.Equal(vbCrLf & f.txtAfter.Text & vbCrLf, Clipboard.GetText())
+        Assert.Equal(f.txtAfter.Text, Clipboard.GetText())
     End Sub
 
     <Fact>
