@@ -32,8 +32,7 @@ Public Class form1
     Private Sub btnPaste_Click(sender As Object, e As EventArgs) Handles btnPaste.Click
         Try
             ' クリップボードからテキストを取得
-            Dim clipboardText As String = Clipboard.GetText()
-            txtBefore.Text = clipboardText
+            txtBefore.Text = Clipboard.GetText()
         Catch ex As Exception
             MsgBox("クリップボードからの貼り付けに失敗しました。" & vbCrLf & ex.Message)
         End Try
@@ -82,9 +81,8 @@ Public Class form1
                 Exit Sub
             End If
 
-            Dim qtyText As String = cmbQty.SelectedItem.ToString()
             Dim qty As Integer = 0
-            If Not Integer.TryParse(qtyText, qty) Then
+            If Not Integer.TryParse(cmbQty.SelectedItem.ToString(), qty) Then
                 MsgBox("0の数は数値で指定してください。")
                 Exit Sub
             End If
@@ -127,10 +125,10 @@ Public Class form1
                     If Char.IsDigit(c) Then
                         ' Every digit in the line gets zeros, not only the leading number: with 2
                         ' zeros, "12a3" becomes "100200a300".
-                        newLine = newLine & CStr(c) & New String("0"c, zeroQty)
+                        newLine = newLine & c & New String("0"c, zeroQty)
                     Else
                         ' 数字でない場合はそのまま新しい行に追加
-                        newLine &= CStr(c)
+                        newLine &= c
                     End If
                 Next
 
