@@ -17,7 +17,7 @@ Public Class form1
     End Sub
     Private Sub FormInit()
         cmbQty.Items.Clear()
-        ' The items are Integers 0 to 6, so the TryParse and CInt below always succeed; 0 leaves
+        ' The items are Integers 0 to 6, so the TryParse below always succeeds; 0 leaves
         ' lines unchanged.
         For q As Integer = 0 To 6
             cmbQty.Items.Add(q)
@@ -111,12 +111,6 @@ Public Class form1
                     Continue For
                 End If
 
-                ' 追加する0の数
-                Dim zeroQty As Integer = 0
-                If cmbQty.SelectedIndex <> -1 Then
-                    zeroQty = CInt(cmbQty.SelectedItem)
-                End If
-
                 Dim newLine As String = ""
 
                 ' 行をループして処理
@@ -125,7 +119,7 @@ Public Class form1
                     If Char.IsDigit(c) Then
                         ' Every digit in the line gets zeros, not only the leading number: with 2
                         ' zeros, "12a3" becomes "100200a300".
-                        newLine = newLine & c & New String("0"c, zeroQty)
+                        newLine = newLine & c & New String("0"c, qty)
                     Else
                         ' 数字でない場合はそのまま新しい行に追加
                         newLine &= c
